@@ -127,8 +127,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox6.SelectedItem = "SWG" Then
-            Dim tex As String = ComboBox3.Text
-            Select Case tex
+            Select Case ComboBox3.Text
                 ' Each Case string has to match, character for character, an item added in
                 ' ComboBox6_SelectedIndexChanged.
                 Case "7/0"
@@ -249,8 +248,7 @@ Public Class Form1
             End Select
         End If
         If ComboBox6.SelectedItem = "AWG" Then
-            Dim tex2 As String = ComboBox3.Text
-            Select Case tex2
+            Select Case ComboBox3.Text
                 ' AWG items carry both the zero-count name and the slash name, and the key is the
                 ' whole string.
                 Case "0000 4/0"
@@ -344,8 +342,7 @@ Public Class Form1
             End Select
         End If
         If ComboBox6.SelectedItem = "Circular mil." Then
-            Dim tex3 As String = ComboBox3.Text
-            Select Case tex3
+            Select Case ComboBox3.Text
                 Case "250"
                     r = 12.7
                 Case "300"
